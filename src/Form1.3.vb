@@ -120,6 +120,46 @@ Partial Public Class Form1
 
 #Region "Button Clicked"
     ''' <summary>
+    ''' Selects Button1 to Button9, on the pattern of Btn10_Click. The number comes from the
+    ''' control's name: Buttons 1 to 5 use option group 1, 6 to 8 group 2 and 9 group 3.
+    ''' </summary>
+    Private Sub Btn1_9_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click,
+                                                                       Button4.Click, Button5.Click, Button6.Click,
+                                                                       Button7.Click, Button8.Click, Button9.Click
+        clicked_Btn = CType(sender, Button)
+        Dim thisBtn As Integer = CInt(clicked_Btn.Name.Substring(6))
+        BtnNumVal = thisBtn - 1
+        If thisBtn <= 5 Then
+            enableOptions(1)
+        ElseIf thisBtn <= 8 Then
+            enableOptions(2)
+        Else
+            enableOptions(3)
+        End If
+
+        If thisBtn = 9 Then
+            clicked_Btn.BackgroundImage = My.Resources.btn9_18_clicked
+        Else
+            clicked_Btn.BackgroundImage = CType(My.Resources.ResourceManager.GetObject("btn" & thisBtn.ToString() & "_clicked"), System.Drawing.Bitmap)
+        End If
+
+        If (myBtn <> thisBtn) And (myBtn <> 0) And (myBtn <> 30) Then
+            saveBtnConfig(myBtn)
+            If PrgBtnsCol(myBtn).BackgroundImage Is Nothing = False Then
+                PrgBtnsCol(myBtn).BackgroundImage.Dispose()
+            End If
+            PrgBtnsCol(myBtn).BackgroundImage = CType(My.Resources.ResourceManager.GetObject("btn" & myBtn.ToString() & "_active"), System.Drawing.Bitmap)
+        End If
+
+        myBtn = thisBtn
+        BtnClicked = True
+        currBtn = thisBtn
+        BtnNum = thisBtn - 1
+
+        Call Me.ProcBtn(clicked_Btn, CObj(currBtn))
+    End Sub
+
+    ''' <summary>
     ''' Selects Button10. Order matters here: the previous button's settings are saved while myBtn
     ''' still holds its number, and only then is myBtn overwritten.
     ''' </summary>

@@ -260,14 +260,6 @@ Partial Public Class Form1
         BtnNum = BtnNumVal
 
 
-        'Check btn 26 is being programmed
-        If myBtn = 26 Then
-            ' Linked buttons 1 to 5 are the same ones Btn26_Click ticks. Saving right away stores
-            ' button 26 without waiting for the next selection.
-            deActivateBtns2(1, 2, 3, 4, 5)
-            saveBtnConfig(myBtn)
-        End If
-
         If myBtn = 25 Then
         End If
 
@@ -286,6 +278,14 @@ Partial Public Class Form1
         ' ProcBtn gets the one-based currBtn, while clicked_Btn was looked up by the zero-based
         ' BtnNumVal.
         ProcBtn(clicked_Btn, currBtn)
+
+        'Check btn 26 is being programmed
+        If myBtn = 26 Then
+            ' Linked buttons 1 to 5 are the same ones Btn26_Click ticks. Saving right away stores
+            ' button 26 without waiting for the next selection.
+            deActivateBtns2(1, 2, 3, 4, 5)
+            saveBtnConfig(myBtn)
+        End If
     End Sub
     ''' <summary>Disable some programming objects on form.
     ''' More space for programming options is needed for this button </summary>  
@@ -418,6 +418,13 @@ Partial Public Class Form1
         DBtnCol(4).checked = True
         DBtnCol(5).checked = True
     End Sub
+    ''' <summary>Ticks the Unassign boxes of the given buttons</summary>
+    Private Sub deActivateBtns2(ByVal ParamArray buttons() As Integer)
+        For Each btn As Integer In buttons
+            DBtnCol(btn).checked = True
+        Next
+    End Sub
+
     ''' <summary>disable objects on form.
     '''  makes all in-active </summary>
     Private Sub disableALL()
@@ -493,8 +500,12 @@ Partial Public Class Form1
 
     ''' <summary>Enables programing control on btns 11-18</summary>
     Private Sub enableTimer()
+        TimerGrpBox.Enabled = True
+    End Sub
 
-
+    ''' <summary>Disables the button timer</summary>
+    Private Sub disableTimer()
+        TimerGrpBox.Enabled = False
     End Sub
 
     ''' <summary>Sets programing options on programm Form</summary>
@@ -512,6 +523,17 @@ Partial Public Class Form1
         LedFlashOptions.Enabled = True
         SetBtnGrpBox.Enabled = False
         SirenTonesGrpBox.Enabled = False
+        PortsGrpBox.Enabled = False
+        ActBtnGrpBox.Enabled = False
+        DBtnGrpBox.Enabled = False
+    End Sub
+
+    ''' <summary>Sets form for siren tones only</summary>
+    Private Sub SirenOnly()
+        SirenTonesGrpBox.Enabled = True
+        SirenOptions.Enabled = True
+        SetBtnGrpBox.Enabled = False
+        LedFlashGrpBox.Enabled = False
         PortsGrpBox.Enabled = False
         ActBtnGrpBox.Enabled = False
         DBtnGrpBox.Enabled = False
@@ -622,6 +644,36 @@ Partial Public Class Form1
         ' setup default clicked button variable
         clicked_Btn = Button1
 
+    End Sub
+
+    ''' <summary>Enables the option boxes of a button group: 1 sirens, 2 flashers, 3 and 4 the
+    ''' outputs, linked buttons and timer, 4 with the flashers too</summary>
+    Private Sub enableOptions(ByVal group As Integer)
+        If group = 1 Then
+            SirenOnly()
+            SetBtnGrpBox.Enabled = True
+        ElseIf group = 2 Then
+            flasherOnly()
+        Else
+            activateAll()
+            clearAllBtn.Enabled = True
+            If group = 3 Then
+                SetBtnGrpBox.Enabled = True
+            Else
+                LedFlashGrpBox.Enabled = True
+                LedFlashOptions.Enabled = True
+            End If
+        End If
+    End Sub
+
+    ''' <summary>Disables the option boxes until a button is picked. The input list of tab 5 is
+    ''' not among them, so inputs can still be picked there.</summary>
+    Private Sub disableOptions(ByVal tab As Integer)
+        disableControls()
+        disableALL()
+        SetBtnGrpBox.Enabled = False
+        LedFlashGrpBox.Enabled = False
+        clearAllBtn.Enabled = False
     End Sub
 
     Private Sub disableControls()

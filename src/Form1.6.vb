@@ -109,6 +109,56 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Stores the screen into BtnStruct(btn - 1). Only buttons 1 to 29: 0 and 30 mean no button is
+    ''' being edited.
+    ''' </summary>
+    Private Sub saveBtnConfig(ByVal btn As Integer)
+        If btn < 1 Or btn > 29 Then Return
+
+        For i As Integer = 0 To 13
+            BtnStruct(btn - 1).APorts(i) = APortsCol(i + 1).Checked
+        Next
+        For i As Integer = 0 To 17
+            BtnStruct(btn - 1).ABtns(i) = ABtnsCol(i + 1).Checked
+            BtnStruct(btn - 1).DBtns(i) = DBtnCol(i + 1).Checked
+        Next
+
+        If StdMode.Checked Then
+            BtnStruct(btn - 1).BtnActionType = 0
+        ElseIf ManMode.Checked Then
+            BtnStruct(btn - 1).BtnActionType = 1
+        Else
+            BtnStruct(btn - 1).BtnActionType = -1
+        End If
+        BtnStruct(btn - 1).BtnActionTimerVal = Val(timerMinVal.Text) * 60 + Val(timerSecVal.Text)
+        BtnStruct(btn - 1).LedFlashValue = LedFlashOptions.SelectedIndex
+        BtnStruct(btn - 1).SirenValue = SirenOptions.SelectedIndex
+    End Sub
+
+    ''' <summary>
+    ''' Shows BtnStruct(btnNum - 1) on the screen, the reverse of saveBtnConfig. The button is
+    ''' taken from btnNum alone.
+    ''' </summary>
+    Private Sub ProcBtn(ByVal btn As Button, ByVal btnNum As Integer)
+        Dim cfg As ButtonConfig = BtnStruct(btnNum - 1)
+
+        For i As Integer = 0 To 13
+            APortsCol(i + 1).Checked = cfg.APorts(i)
+        Next
+        For i As Integer = 0 To 17
+            ABtnsCol(i + 1).Checked = cfg.ABtns(i)
+            DBtnCol(i + 1).Checked = cfg.DBtns(i)
+        Next
+
+        StdMode.Checked = (cfg.BtnActionType = 0)
+        ManMode.Checked = (cfg.BtnActionType = 1)
+        timerSecVal.Text = cfg.BtnActionTimerVal Mod 60
+        timerMinVal.Text = cfg.BtnActionTimerVal \ 60
+        LedFlashOptions.SelectedIndex = cfg.LedFlashValue
+        SirenOptions.SelectedIndex = cfg.SirenValue
+    End Sub
+
 #End Region
 
     ''' <summary>
@@ -230,7 +280,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Goes through SaveFile, which falls back to the dialog when no path is known yet.
     ''' </summary>
-    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         SaveFile()
     End Sub
 

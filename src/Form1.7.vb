@@ -54,7 +54,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SendPrgBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendPrgBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         If BtnClicked = False Then
             MessageBox.Show("No Buttons Programmed. Please Program at least one button")
 
@@ -64,6 +64,48 @@ Partial Public Class Form1
             SendPrg()
 
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Sends every button's configuration to the device, one output report per button in BtnID
+    ''' order. Report: 0 report ID, 1 BtnID, 2-3 APorts bits, 4-6 ABtns bits, 7-9 DBtns bits,
+    ''' 10 action type, 11-12 timer (low byte first), 13 flasher, 14 siren; negatives sent as 0.
+    ''' </summary>
+    Private Sub SendPrg()
+        StatusBar.Text = "Programming device..."
+        Refresh()
+
+        Dim report() As Byte = IxlatoUSBDevice.Outputs.DataBuf
+        For btn As Integer = 0 To 28
+            Array.Clear(report, 0, IxlatoUSBDevice.Outputs.RptByteLen)
+            report(1) = BtnStruct(btn).BtnID
+            PackBits(report, 2, BtnStruct(btn).APorts)
+            PackBits(report, 4, BtnStruct(btn).ABtns)
+            PackBits(report, 7, BtnStruct(btn).DBtns)
+            report(10) = Math.Max(0, BtnStruct(btn).BtnActionType)
+            Dim timerVal As Integer = Math.Max(0, BtnStruct(btn).BtnActionTimerVal)
+            report(11) = timerVal And &HFF
+            report(12) = timerVal >> 8
+            report(13) = Math.Max(0, BtnStruct(btn).LedFlashValue)
+            report(14) = Math.Max(0, BtnStruct(btn).SirenValue)
+
+            If IxlatoUSBDevice.WriteOutput() = False Then
+                StatusBar.Text = "Programming Failed"
+                MessageBox.Show("Button " & BtnStruct(btn).BtnID & " could not be written to the device.", "Program Device Failed", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                Return
+            End If
+        Next
+
+        StatusBar.Text = "Device Programmed Successfully"
+    End Sub
+
+    ''' <summary>Sets bit i of the bytes from offset on (low byte first) for each set bit i</summary>
+    Private Sub PackBits(ByVal report() As Byte, ByVal offset As Integer, ByVal bits As BitArray)
+        For i As Integer = 0 To bits.Count - 1
+            If bits(i) Then
+                report(offset + i \ 8) = report(offset + i \ 8) Or (1 << (i Mod 8))
+            End If
+        Next
     End Sub
 
     Private Sub SirenOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -76,8 +118,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
+    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click, ToolStripButton2.Click
         AboutIXLATO.Show()
+    End Sub
+
+    Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
+        IXLATOGuide.Show()
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click

@@ -1724,6 +1724,7 @@ Partial Class Form1
         Me.timerMinVal.Name = "timerMinVal"
         Me.timerMinVal.Size = New System.Drawing.Size(67, 22)
         Me.timerMinVal.TabIndex = 95
+        Me.timerMinVal.Tag = "0"
         '
         'BtnTimerLabel
         '
@@ -1748,6 +1749,7 @@ Partial Class Form1
         Me.timerSecVal.Name = "timerSecVal"
         Me.timerSecVal.Size = New System.Drawing.Size(67, 22)
         Me.timerSecVal.TabIndex = 90
+        Me.timerSecVal.Tag = "0"
         '
         'TestLabel
         '
@@ -2883,7 +2885,6 @@ Partial Class Form1
         Me.Controls.Add(Me.Panel_19_21)
         Me.Controls.Add(Me.Panel_6_8)
         Me.Controls.Add(Me.Panel_9_18)
-        Me.Controls.Add(Me.TestLabel)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.miniLight8)
         Me.Controls.Add(Me.miniLight7)
