@@ -591,34 +591,12 @@ Partial Public Class Form1
         Panel_6_8.Enabled = False
         Panel_19_21.Enabled = False
 
-        ' Set form title
-        Me.Text = "IXLATO IntelliSiren™ -- Untitled File"
-
         'Create Collections
         CreateConfigColl()
         CreateBtnColl()
 
-        ' Setup Button struct
-        InitializeBtnStruct()
-
-        ' Set Other btns as input
-        BtnStruct(19).BtnActionType = 1
-        BtnStruct(20).BtnActionType = 1
-        BtnStruct(21).BtnActionType = 1
-        BtnStruct(22).BtnActionType = 1
-        BtnStruct(23).BtnActionType = 1
-        BtnStruct(24).BtnActionType = 1
-        BtnStruct(25).BtnActionType = 1
-        BtnStruct(26).BtnActionType = 1
-        BtnStruct(28).BtnActionType = 1
-
-        ' Set Default configuration
-        BtnStruct(24).SirenValue = 4
-        BtnStruct(25).DBtns(0) = True
-        BtnStruct(25).DBtns(1) = True
-        BtnStruct(25).DBtns(2) = True
-        BtnStruct(25).DBtns(3) = True
-        BtnStruct(25).DBtns(4) = True
+        ' Setup Button struct with its defaults
+        SetDefaultConfig()
 
         ' Save default 
         InitializeSaveBtnStruct()
@@ -644,6 +622,37 @@ Partial Public Class Form1
         ' setup default clicked button variable
         clicked_Btn = Button1
 
+    End Sub
+
+    ''' <summary>A new configuration: every button at its defaults and no file open</summary>
+    Private Sub SetDefaultConfig()
+        ' Set form title
+        Me.Text = "IXLATO IntelliSiren™ -- Untitled File"
+
+        currFilePath = Nothing
+        fileLoaded = False
+
+        ' Setup Button struct
+        InitializeBtnStruct()
+
+        ' Set Other btns as input
+        BtnStruct(19).BtnActionType = 1
+        BtnStruct(20).BtnActionType = 1
+        BtnStruct(21).BtnActionType = 1
+        BtnStruct(22).BtnActionType = 1
+        BtnStruct(23).BtnActionType = 1
+        BtnStruct(24).BtnActionType = 1
+        BtnStruct(25).BtnActionType = 1
+        BtnStruct(26).BtnActionType = 1
+        BtnStruct(28).BtnActionType = 1
+
+        ' Set Default configuration
+        BtnStruct(24).SirenValue = 4
+        BtnStruct(25).DBtns(0) = True
+        BtnStruct(25).DBtns(1) = True
+        BtnStruct(25).DBtns(2) = True
+        BtnStruct(25).DBtns(3) = True
+        BtnStruct(25).DBtns(4) = True
     End Sub
 
     ''' <summary>Enables the option boxes of a button group: 1 sirens, 2 flashers, 3 and 4 the

@@ -278,6 +278,78 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' A new configuration: every button back at its defaults, and the button being edited shown
+    ''' with them.
+    ''' </summary>
+    Private Sub NewToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripBtn.Click, NewToolStripButton.Click
+        SetDefaultConfig()
+        ClearCfg()
+        If myBtn >= 1 And myBtn <= 29 Then ProcBtn(clicked_Btn, myBtn)
+    End Sub
+
+    Private Sub OpenToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripBtn.Click, OpenToolStripButton.Click
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Filter = "IXLATO Config files (*.xml)|*.xml"
+        openFileDialog1.RestoreDirectory = True
+
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            OpenFile(openFileDialog1.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads back a file that SaveFile wrote. A file that cannot be read changes nothing.
+    ''' </summary>
+    Private Sub OpenFile(ByVal filePath As String)
+        Dim loaded(29) As ButtonConfig
+        Dim modes() As Boolean
+
+        Try
+            Dim config As New XmlDocument()
+            config.Load(filePath)
+            Dim root As XmlElement = config("IXLATOControlConfig")
+            modes = {root("FlashMode").InnerText = "1", root("StandbyMode").InnerText = "1", root("NightMode").InnerText = "1",
+                     root("IgnitionMode").InnerText = "1", root("DayMode").InnerText = "1"}
+
+            ' Ports hold 14 digits and linked buttons 18, the first digit for number 1.
+            For Each node As XmlElement In root.GetElementsByTagName("Button")
+                Dim cfg As New ButtonConfig
+                cfg.Initialize()
+                cfg.BtnID = CSByte(node("ButtonID").InnerText)
+                For i As Integer = 0 To 13
+                    cfg.APorts(i) = (node("ActivatePorts").InnerText(i) = "1"c)
+                Next
+                For i As Integer = 0 To 17
+                    cfg.ABtns(i) = (node("ActivateButtons").InnerText(i) = "1"c)
+                    cfg.DBtns(i) = (node("DeActivateButtons").InnerText(i) = "1"c)
+                Next
+                cfg.BtnActionType = CSByte(node("ActionButtonType").InnerText)
+                cfg.BtnActionTimerVal = CInt(node("TimerValue").InnerText)
+                cfg.LedFlashValue = CSByte(node("FlasherOptions").InnerText)
+                cfg.SirenValue = CSByte(node("SirenOptions").InnerText)
+                loaded(cfg.BtnID - 1) = cfg
+            Next
+        Catch exc As Exception
+            Debug.WriteLine(exc.ToString())
+
+            MessageBox.Show(exc.Message, "Open File Failed", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            Return
+        End Try
+
+        BtnStruct = loaded
+        FlashMode = modes(0)
+        StandbyMode = modes(1)
+        NightMode = modes(2)
+        IgnMode = modes(3)
+        DayMode = modes(4)
+
+        currFilePath = filePath
+        Me.Text = "IXLATO IntelliSiren™ -- " + currFilePath
+        fileLoaded = True
+        If myBtn >= 1 And myBtn <= 29 Then ProcBtn(clicked_Btn, myBtn)
+    End Sub
+
+    ''' <summary>
     ''' Goes through SaveFile, which falls back to the dialog when no path is known yet.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click

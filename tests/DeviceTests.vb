@@ -1,6 +1,23 @@
 Public Class DeviceTests
 
     <Fact>
+    Sub ProgramDeviceSendsOneReportPerButton()
+        Using form As Form1 = OpenForm1(plugged:=True)
+            EditButton10(form)
+            form.timerMinVal.Text = "5"
+            form.PrgToolStripBtn.PerformClick()
+
+            Dim reports() As String = File.ReadAllLines(DeviceFile()).Skip(1).ToArray()
+            Dim rest As String = String.Concat(Enumerable.Repeat(" 00", 50))
+            Assert.Equal(29, reports.Length)
+            Assert.Equal("00 0A 05 00 02 00 00 00 00 00 01 31 01 00 00" & rest, reports(9))
+            Assert.Equal("00 19 00 00 00 00 00 00 00 00 01 00 00 00 04" & rest, reports(24))
+            Assert.Equal("00 1A 00 00 00 00 00 1F 00 00 01 00 00 00 00" & rest, reports(25))
+            Assert.Equal("Device Programmed Successfully", form.StatusBar.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Sub StatusFollowsTheDeviceBeingPluggedAndUnplugged()
         Using form As Form1 = OpenForm1()
             Assert.Equal("Device Disconnected", form.StatusBar.Text)
