@@ -2,9 +2,7 @@ Public Class StartTests
 
     <Fact>
     Sub ProgramStartShowsForm1AfterTheSplash()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Environment.SetEnvironmentVariable("CYUSB_DEVICES", folder)
+        NewDeviceFolder()
         Dim title As String = Nothing, status As String = Nothing, splashSeen As Boolean = False
         Dim watch As New Timer() With {.Interval = 50}
         AddHandler watch.Tick,

@@ -5,15 +5,20 @@ Module Ui
 
     ''' <summary>Opens Form1 with a new, empty device folder; plugs the device in first if asked.</summary>
     Function OpenForm1(Optional plugged As Boolean = False) As Form1
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Environment.SetEnvironmentVariable("CYUSB_DEVICES", folder)
+        NewDeviceFolder()
         If plugged Then File.WriteAllText(DeviceFile(), "Test Controller" & Environment.NewLine)
         Dim form As New Form1()
         form.Show()
         Application.DoEvents()
         Return form
     End Function
+
+    ''' <summary>Points CYUSB_DEVICES at a new, empty folder: no device is plugged in.</summary>
+    Sub NewDeviceFolder()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Environment.SetEnvironmentVariable("CYUSB_DEVICES", folder)
+    End Sub
 
     Function DeviceFile() As String
         Return Path.Combine(Environment.GetEnvironmentVariable("CYUSB_DEVICES"), "FE1E-1001")
