@@ -665,7 +665,6 @@ Partial Public Class Form1
             flasherOnly()
         Else
             activateAll()
-            clearAllBtn.Enabled = True
             If group = 3 Then
                 SetBtnGrpBox.Enabled = True
             Else
@@ -682,7 +681,6 @@ Partial Public Class Form1
         disableALL()
         SetBtnGrpBox.Enabled = False
         LedFlashGrpBox.Enabled = False
-        clearAllBtn.Enabled = False
     End Sub
 
     Private Sub disableControls()

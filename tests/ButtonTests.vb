@@ -24,6 +24,9 @@ Public Class ButtonTests
             Assert.False(form.Port2ChkBox.Checked)
             form.InputSelectBox.SelectedIndex = 0
             Assert.True(form.Port2ChkBox.Checked)
+            form.ABtn2ChkBox.Checked = True
+            form.clearAllBtn.PerformClick()
+            Assert.False(form.Port2ChkBox.Checked Or form.ABtn2ChkBox.Checked)
 
             ' Park Kill (button 26) unassigns buttons 1 to 5 and takes nothing from the input before it.
             form.InputSelectBox.SelectedIndex = 4
@@ -41,7 +44,8 @@ Public Class ButtonTests
     Sub TabSwitchDisablesTheOptionsUntilAButtonOfItsGroupIsPicked()
         Using form As Form1 = OpenForm1()
             ClickTab(form, 2)
-            Assert.False(form.SetBtnGrpBox.Enabled Or form.PortsGrpBox.Enabled Or form.TimerGrpBox.Enabled Or form.clearAllBtn.Enabled)
+            Assert.False(form.SetBtnGrpBox.Enabled Or form.PortsGrpBox.Enabled Or form.TimerGrpBox.Enabled)
+            Assert.True(form.clearAllBtn.Enabled)
             form.Button10.PerformClick()
             Assert.True(form.SetBtnGrpBox.Enabled And form.PortsGrpBox.Enabled And form.ActBtnGrpBox.Enabled And
                         form.DBtnGrpBox.Enabled And form.TimerGrpBox.Enabled And form.clearAllBtn.Enabled)
