@@ -67,6 +67,7 @@ Partial Public Class Form1
             Next
             For Indx = 19 To 21
                 fileName = PrgBtnsCol(Indx).Name.Substring(6)
+                If PrgBtnsCol(Indx).backgroundImage IsNot Nothing Then PrgBtnsCol(Indx).backgroundImage.Dispose()
                 PrgBtnsCol(Indx).BackgroundImage = CType(My.Resources.ResourceManager.GetObject("btn" & fileName.ToString()), Bitmap)
             Next
 

@@ -207,8 +207,8 @@ Partial Public Class Form1
             myBtn = 30
 
             setActiveBtns(5)
-            ' Clearing the selection raises SelectedIndexChanged when an item was selected.
-            ' Because myBtn is already 30 at that point, the handler does not save a button.
+            ' Clearing the selection raises SelectedIndexChanged when an item was selected. The
+            ' handler returns at once for index -1, so myBtn stays 30.
             InputSelectBox.SelectedIndex = -1
 
             TabPage5.Controls.Add(TimerGrpBox)
@@ -237,11 +237,14 @@ Partial Public Class Form1
 
     ''' <summary>Enables programing controls for inputs 8-18.  sets available controls on the form</summary>    
     Private Sub Inputs22_29_Click(sender As Object, e As EventArgs) Handles InputSelectBox.SelectedIndexChanged
+        ' A cleared selection picks no input.
+        If InputSelectBox.SelectedIndex = -1 Then Exit Sub
+
         ' Set local var btnArrPos
         BtnNumVal = InputSelectBox.SelectedIndex + 21
 
         ' Set Clicked Button
-        clicked_Btn = DirectCast(PrgBtnsCol(BtnNumVal), Button)
+        clicked_Btn = DirectCast(PrgBtnsCol(BtnNumVal + 1), Button)
 
         ' The save uses the old myBtn, so it must come before myBtn is reassigned below. BtnNumVal
         ' + 1 is the new button, so reselecting the same one does not save, and 0 and 30 mean no
@@ -275,8 +278,7 @@ Partial Public Class Form1
         ElseIf myBtn = 29 Then
             input_29()
         End If
-        ' ProcBtn gets the one-based currBtn, while clicked_Btn was looked up by the zero-based
-        ' BtnNumVal.
+        ' ProcBtn gets the one-based currBtn, the number of clicked_Btn.
         ProcBtn(clicked_Btn, currBtn)
 
         'Check btn 26 is being programmed

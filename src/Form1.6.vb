@@ -213,7 +213,10 @@ Partial Public Class Form1
         Me.Top = 0
         Me.Left = 0
 
-        Dim ScaleX As Integer, ScaleY As Integer
+        ' The form is scaled to fill the screen's working area.
+        Dim ScaleX As Single, ScaleY As Single
+        ScaleX = Screen.PrimaryScreen.WorkingArea.Width / Me.Width
+        ScaleY = Screen.PrimaryScreen.WorkingArea.Height / Me.Height
 
         'resizes the form itself
 
@@ -564,6 +567,7 @@ Partial Public Class Form1
                 Debug.WriteLine(exc.ToString())
 
                 MessageBox.Show(exc.Message, "Save File Failed", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                writer.Close()
             End Try
         End If
 
@@ -765,6 +769,8 @@ Partial Public Class Form1
                 Debug.WriteLine(exc.ToString())
 
                 MessageBox.Show(exc.Message, "Save File Failed", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                writer.Close()
+                xmlFileStream.Close()
             End Try
         End If
 

@@ -37,6 +37,16 @@ Public Class ButtonTests
             form.InputSelectBox.SelectedIndex = 7
             Assert.True(form.TimerGrpBox.Enabled)
             Assert.False(form.PortsGrpBox.Enabled Or form.ActBtnGrpBox.Enabled Or form.DBtnGrpBox.Enabled)
+
+            ' Coming back to this tab clears the pick; Clear All then leaves button 21 alone.
+            ClickTab(form, 3)
+            form.Button21.PerformClick()
+            form.Port2ChkBox.Checked = True
+            ClickTab(form, 4)
+            form.clearAllBtn.PerformClick()
+            ClickTab(form, 3)
+            form.Button21.PerformClick()
+            Assert.True(form.Port2ChkBox.Checked)
         End Using
     End Sub
 
