@@ -1,20 +1,13 @@
-Imports CyUSB
-Imports System.Collections.ObjectModel
-Imports System.Activities.Tracking
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-Imports System.Drawing.Imaging
-
 Partial Public Class Form1
     Inherits Form
 
-#Region ""
     ''' <summary>
     ''' BtnType 1 to 4 gives one group its active images and the rest their normal images. 5 resets
     ''' all 21, and any other value changes nothing. Items are late-bound Objects, so a wrong member
     ''' name fails only at run time.
     ''' </summary>
     Private Sub setActiveBtns(ByVal BtnType As Integer)
-        Dim Btn_b, Btn_o, Btn_heater, Btn_wlf, Btn_bf, Btn_ddx, Btn_chronoR, Btn_chronoL, Btn_beatR, Btn_beatL, Btn_speedR, Btn_speedL, Indx As Integer
+        Dim Btn_b, Btn_o, Btn_heater, Indx As Integer
         Dim fileName As Object = Nothing
 
         ' In every branch the loops together cover positions 1 to 21 exactly once, so the
@@ -92,6 +85,5 @@ Partial Public Class Form1
 
         End If
     End Sub
-#End Region
 
 End Class

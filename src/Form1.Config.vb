@@ -374,27 +374,12 @@ Partial Public Class Form1
         If currFilePath Is Nothing Then
             SaveFileAs()
         Else
-            Dim selectedPath As String = ""
-            Dim saveFileDialog1 As New SaveFileDialog()
-
             Dim myBtnId As Integer = 0
             Dim TimerVal As Integer
             Dim FlasherOpt As SByte
             Dim SirenType As SByte
-            Dim FlashMode As Boolean
-            Dim StandbyMode As Boolean
-            Dim NightMode As Boolean
-            Dim IgnMode As Boolean
-            Dim DayMode As Boolean
-            Dim APorts As Boolean
-            Dim ABtns As Boolean
-            Dim DBtns As Boolean
             Dim BtnActionType As SByte
 
-
-            saveFileDialog1.FileName = currFilePath
-
-            currFilePath = saveFileDialog1.FileName
 
             StatusBar.Text = "Saving file..."
 
@@ -416,7 +401,6 @@ Partial Public Class Form1
 
                 'Save Flash Mode State
                 writer.WriteStartElement("FlashMode")
-                FlashMode = Me.FlashMode
                 If FlashMode = True Then
                     ' The Integer is turned into the text "1"; the two branches cover every
                     ' Boolean, so each mode element holds exactly one digit.
@@ -428,7 +412,6 @@ Partial Public Class Form1
 
                 'Save Standby Mode State
                 writer.WriteStartElement("StandbyMode")
-                StandbyMode = Me.StandbyMode
                 If StandbyMode = True Then
                     writer.WriteString(1)
                 ElseIf StandbyMode = False Then
@@ -438,7 +421,6 @@ Partial Public Class Form1
 
                 'Save Night Mode State
                 writer.WriteStartElement("NightMode")
-                NightMode = Me.NightMode
                 If NightMode = True Then
                     writer.WriteString(1)
                 ElseIf NightMode = False Then
@@ -448,7 +430,6 @@ Partial Public Class Form1
 
                 'Save Ignition Mode State
                 writer.WriteStartElement("IgnitionMode")
-                IgnMode = Me.IgnMode
                 If IgnMode = True Then
                     writer.WriteString(1)
                 ElseIf IgnMode = False Then
@@ -458,7 +439,6 @@ Partial Public Class Form1
 
                 'Save Day Mode State
                 writer.WriteStartElement("DayMode")
-                DayMode = Me.DayMode
                 If DayMode = True Then
                     writer.WriteString(1)
                 ElseIf DayMode = False Then
@@ -478,8 +458,7 @@ Partial Public Class Form1
                     ' port 1; ports 1 and 3 on give 10100000000000. BtnStruct(n).APorts must hold
                     ' at least 14 entries or the index error lands in the Catch.
                     For port As Integer = 1 To 14
-                        APorts = BtnStruct(myBtnId).APorts(port - 1)
-                        If APorts = True Then
+                        If BtnStruct(myBtnId).APorts(port - 1) Then
                             writer.WriteString(1)
                         Else
                             writer.WriteString(0)
@@ -492,8 +471,7 @@ Partial Public Class Form1
                     ' Same packing with 18 digits, index actBtn - 1, so ABtns needs at least 18
                     ' entries; only buttons 1 and 18 on gives 100000000000000001.
                     For actBtn As Integer = 1 To 18
-                        ABtns = BtnStruct(myBtnId).ABtns(actBtn - 1)
-                        If ABtns = True Then
+                        If BtnStruct(myBtnId).ABtns(actBtn - 1) Then
                             writer.WriteString(1)
                         Else
                             writer.WriteString(0)
@@ -506,8 +484,7 @@ Partial Public Class Form1
                     ' Same 18-digit packing for the buttons this button switches off, read from
                     ' DBtns.
                     For deactBtn As Integer = 1 To 18
-                        DBtns = BtnStruct(myBtnId).DBtns(deactBtn - 1)
-                        If DBtns = True Then
+                        If BtnStruct(myBtnId).DBtns(deactBtn - 1) Then
                             writer.WriteString(1)
                         Else
                             writer.WriteString(0)
@@ -575,21 +552,12 @@ Partial Public Class Form1
 
     Private Sub SaveFileAs()
 
-        Dim selectedPath As String = ""
         Dim saveFileDialog1 As New SaveFileDialog()
 
         Dim myBtnId As Integer = 0
         Dim TimerVal As Integer
         Dim FlasherOpt As SByte
         Dim SirenType As SByte
-        Dim FlashMode As Boolean
-        Dim StandbyMode As Boolean
-        Dim NightMode As Boolean
-        Dim IgnMode As Boolean
-        Dim DayMode As Boolean
-        Dim APorts As Boolean
-        Dim ABtns As Boolean
-        Dim DBtns As Boolean
         Dim BtnActionType As SByte
 
 
@@ -627,7 +595,6 @@ Partial Public Class Form1
 
                 'Save Flash Mode State
                 writer.WriteStartElement("FlashMode")
-                FlashMode = Me.FlashMode
                 If FlashMode = True Then
                     writer.WriteString(1)
                 ElseIf FlashMode = False Then
@@ -637,7 +604,6 @@ Partial Public Class Form1
 
                 'Save Standby Mode State
                 writer.WriteStartElement("StandbyMode")
-                StandbyMode = Me.StandbyMode
                 If StandbyMode = True Then
                     writer.WriteString(1)
                 ElseIf StandbyMode = False Then
@@ -647,7 +613,6 @@ Partial Public Class Form1
 
                 'Save Night Mode State
                 writer.WriteStartElement("NightMode")
-                NightMode = Me.NightMode
                 If NightMode = True Then
                     writer.WriteString(1)
                 ElseIf NightMode = False Then
@@ -657,7 +622,6 @@ Partial Public Class Form1
 
                 'Save Ignition Mode State
                 writer.WriteStartElement("IgnitionMode")
-                IgnMode = Me.IgnMode
                 If IgnMode = True Then
                     writer.WriteString(1)
                 ElseIf IgnMode = False Then
@@ -667,7 +631,6 @@ Partial Public Class Form1
 
                 'Save Day Mode State
                 writer.WriteStartElement("DayMode")
-                DayMode = Me.DayMode
                 If DayMode = True Then
                     writer.WriteString(1)
                 ElseIf DayMode = False Then
@@ -684,8 +647,7 @@ Partial Public Class Form1
                     writer.WriteStartElement("ActivatePorts")
 
                     For port As Integer = 1 To 14
-                        APorts = BtnStruct(myBtnId).APorts(port - 1)
-                        If APorts = True Then
+                        If BtnStruct(myBtnId).APorts(port - 1) Then
                             writer.WriteString(1)
                         Else
                             writer.WriteString(0)
@@ -697,8 +659,7 @@ Partial Public Class Form1
                     writer.WriteStartElement("ActivateButtons")
 
                     For actBtn As Integer = 1 To 18
-                        ABtns = BtnStruct(myBtnId).ABtns(actBtn - 1)
-                        If ABtns = True Then
+                        If BtnStruct(myBtnId).ABtns(actBtn - 1) Then
                             writer.WriteString(1)
                         Else
                             writer.WriteString(0)
@@ -709,8 +670,7 @@ Partial Public Class Form1
                     writer.WriteStartElement("DeActivateButtons")
 
                     For deactBtn As Integer = 1 To 18
-                        DBtns = BtnStruct(myBtnId).DBtns(deactBtn - 1)
-                        If DBtns = True Then
+                        If BtnStruct(myBtnId).DBtns(deactBtn - 1) Then
                             writer.WriteString(1)
                         Else
                             writer.WriteString(0)

@@ -1,6 +1,4 @@
-Imports System.IO
 Imports CyUSB
-Imports System.Runtime.InteropServices
 
 
 Partial Public Class Form1
@@ -18,8 +16,6 @@ Partial Public Class Form1
         ' Indexes 0 to 4 map to TabPage1 to TabPage5. Any other index changes nothing after the
         ' save above.
         Dim index As Integer = MyTabControl.SelectedIndex
-        Dim dummy As [Object]
-        dummy = Nothing
 
         If index = 0 Then
             'Disable Options Config

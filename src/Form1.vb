@@ -1,4 +1,3 @@
-Imports System.IO
 Imports CyUSB
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
