@@ -156,7 +156,7 @@ Partial Public Class Form1
         currBtn = thisBtn
         BtnNum = thisBtn - 1
 
-        Call Me.ProcBtn(clicked_Btn, CObj(currBtn))
+        Call Me.ProcBtn(clicked_Btn, currBtn)
     End Sub
 
     ''' <summary>
@@ -188,10 +188,9 @@ Partial Public Class Form1
         BtnClicked = True
         currBtn = 10
         ' BtnNum and BtnNumVal are always one less than the button number.
-        BtnNum = CInt(9)
+        BtnNum = 9
 
-        ' currBtn is passed boxed as Object.
-        Call Me.ProcBtn(Button10, CObj(currBtn))
+        Call Me.ProcBtn(Button10, currBtn)
     End Sub
     Private Sub Btn11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         clicked_Btn = CType(sender, Button)
@@ -212,9 +211,9 @@ Partial Public Class Form1
         myBtn = 11
         BtnClicked = True
         currBtn = 11
-        BtnNum = CInt(10)
+        BtnNum = 10
 
-        Call Me.ProcBtn(Button11, CObj(currBtn))
+        Call Me.ProcBtn(Button11, currBtn)
     End Sub
     Private Sub Btn12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         clicked_Btn = CType(sender, Button)
@@ -234,9 +233,9 @@ Partial Public Class Form1
         myBtn = 12
         BtnClicked = True
         currBtn = 12
-        BtnNum = CInt(11)
+        BtnNum = 11
 
-        Call Me.ProcBtn(Button12, CObj(currBtn))
+        Call Me.ProcBtn(Button12, currBtn)
     End Sub
     Private Sub Btn13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         clicked_Btn = CType(sender, Button)
@@ -256,9 +255,9 @@ Partial Public Class Form1
         myBtn = 13
         BtnClicked = True
         currBtn = 13
-        BtnNum = CInt(12)
+        BtnNum = 12
 
-        Call Me.ProcBtn(Button13, CObj(currBtn))
+        Call Me.ProcBtn(Button13, currBtn)
 
     End Sub
     Private Sub Btn14_Click(sender As Object, e As EventArgs) Handles Button14.Click
@@ -279,9 +278,9 @@ Partial Public Class Form1
         myBtn = 14
         BtnClicked = True
         currBtn = 14
-        BtnNum = CInt(13)
+        BtnNum = 13
 
-        Call Me.ProcBtn(Button14, CObj(currBtn))
+        Call Me.ProcBtn(Button14, currBtn)
     End Sub
     Private Sub Btn15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         clicked_Btn = CType(sender, Button)
@@ -301,9 +300,9 @@ Partial Public Class Form1
         myBtn = 15
         BtnClicked = True
         currBtn = 15
-        BtnNum = CInt(14)
+        BtnNum = 14
 
-        Call Me.ProcBtn(Button15, CObj(currBtn))
+        Call Me.ProcBtn(Button15, currBtn)
     End Sub
     Private Sub Btn16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         clicked_Btn = CType(sender, Button)
@@ -323,9 +322,9 @@ Partial Public Class Form1
         myBtn = 16
         BtnClicked = True
         currBtn = 16
-        BtnNum = CInt(15)
+        BtnNum = 15
 
-        Call Me.ProcBtn(Button16, CObj(currBtn))
+        Call Me.ProcBtn(Button16, currBtn)
     End Sub
     Private Sub Btn17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         clicked_Btn = CType(sender, Button)
@@ -345,9 +344,9 @@ Partial Public Class Form1
         myBtn = 17
         BtnClicked = True
         currBtn = 17
-        BtnNum = CInt(16)
+        BtnNum = 16
 
-        Call Me.ProcBtn(Button17, CObj(currBtn))
+        Call Me.ProcBtn(Button17, currBtn)
     End Sub
     Private Sub Btn18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         clicked_Btn = CType(sender, Button)
@@ -367,9 +366,9 @@ Partial Public Class Form1
         myBtn = 18
         BtnClicked = True
         currBtn = 18
-        BtnNum = CInt(17)
+        BtnNum = 17
 
-        Call Me.ProcBtn(Button18, CObj(currBtn))
+        Call Me.ProcBtn(Button18, currBtn)
 
     End Sub
     Private Sub Btn19_Click(sender As Object, e As EventArgs) Handles Button19.Click
@@ -392,9 +391,9 @@ Partial Public Class Form1
         myBtn = 19
         BtnClicked = True
         currBtn = 19
-        BtnNum = CInt(18)
+        BtnNum = 18
 
-        Call Me.ProcBtn(Button19, CObj(currBtn))
+        Call Me.ProcBtn(Button19, currBtn)
 
     End Sub
     Private Sub Btn20_Click(sender As Object, e As EventArgs) Handles Button20.Click
@@ -416,9 +415,9 @@ Partial Public Class Form1
         myBtn = 20
         BtnClicked = True
         currBtn = 20
-        BtnNum = CInt(19)
+        BtnNum = 19
 
-        Call Me.ProcBtn(Button20, CObj(currBtn))
+        Call Me.ProcBtn(Button20, currBtn)
     End Sub
     Private Sub Btn21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         clicked_Btn = CType(sender, Button)
@@ -439,9 +438,9 @@ Partial Public Class Form1
         myBtn = 21
         BtnClicked = True
         currBtn = 21
-        BtnNum = CInt(20)
+        BtnNum = 20
 
-        Call Me.ProcBtn(Button21, CObj(currBtn))
+        Call Me.ProcBtn(Button21, currBtn)
 
     End Sub
 #End Region

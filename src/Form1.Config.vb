@@ -205,8 +205,8 @@ Partial Public Class Form1
 
         On Error Resume Next
 
-        ' Zero is the normal window state; a minimized or maximized form returns here untouched.
-        If (Form.WindowState <> 0) Then Return
+        ' A minimized or maximized form returns here untouched.
+        If (Form.WindowState <> FormWindowState.Normal) Then Return
 
         'repositions the top left hand corner of the form
 
