@@ -355,7 +355,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Goes through SaveFile, which falls back to the dialog when no path is known yet.
     ''' </summary>
-    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+    Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         SaveFile()
     End Sub
 

@@ -41,7 +41,7 @@ Partial Public Class Form1
         SaveFile()
     End Sub
 
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrgToolStripBtn.Click
+    Private Sub PrgToolStripBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrgToolStripBtn.Click
         ' Sending is refused until a button has been picked.
         If BtnClicked = False Then
             MessageBox.Show("No Buttons Programmed. Please Program at least one button")
@@ -54,7 +54,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SendPrgBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub SendPrgBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         If BtnClicked = False Then
             MessageBox.Show("No Buttons Programmed. Please Program at least one button")
 
@@ -114,7 +114,7 @@ Partial Public Class Form1
     Private Sub TimerModeSec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub TimerModeMin_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerModeMin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class Form1
         System.Diagnostics.Process.Start(IXLATO_URL)
     End Sub
 
-    Private Sub GroupBox7_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputGrpBox.Enter
+    Private Sub InputGrpBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputGrpBox.Enter
 
     End Sub
 

@@ -5,7 +5,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>Opens up configuration for sirens tab. >Relay Control Config Screen 1-8 btns.   sets Siren options</summary>
-    Private Sub sirenTab(sender As Object, e As EventArgs) Handles ActBtnTab.Click
+    Private Sub ActBtnTab_Click(sender As Object, e As EventArgs) Handles ActBtnTab.Click
         ' Relay Tab Click Events Procedures
         saveBtnConfig(myBtn)
 
@@ -232,7 +232,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>Enables programing controls for inputs 8-18.  sets available controls on the form</summary>    
-    Private Sub Inputs22_29_Click(sender As Object, e As EventArgs) Handles InputSelectBox.SelectedIndexChanged
+    Private Sub InputSelectBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles InputSelectBox.SelectedIndexChanged
         ' A cleared selection picks no input.
         If InputSelectBox.SelectedIndex = -1 Then Exit Sub
 
@@ -281,7 +281,7 @@ Partial Public Class Form1
         If myBtn = 26 Then
             ' Linked buttons 1 to 5 are the same ones Btn26_Click ticks. Saving right away stores
             ' button 26 without waiting for the next selection.
-            deActivateBtns2(1, 2, 3, 4, 5)
+            deActivateBtns(1, 2, 3, 4, 5)
             saveBtnConfig(myBtn)
         End If
     End Sub
@@ -319,7 +319,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>Programs 11-18 input buttons</summary>    
-    Private Sub Button23_Click(sender As Object, e As EventArgs)
+    Private Sub Btn23_Click(sender As Object, e As EventArgs)
         ' Set local var btnArrPos
         BtnNumVal = 22
 
@@ -417,7 +417,7 @@ Partial Public Class Form1
         DBtnCol(5).checked = True
     End Sub
     ''' <summary>Ticks the Unassign boxes of the given buttons</summary>
-    Private Sub deActivateBtns2(ByVal ParamArray buttons() As Integer)
+    Private Sub deActivateBtns(ByVal ParamArray buttons() As Integer)
         For Each btn As Integer In buttons
             DBtnCol(btn).checked = True
         Next
@@ -581,7 +581,7 @@ Partial Public Class Form1
 
     ''' <summary>Initialize objects and feedback components</summary>
     Private Sub initProg()
-        ' This matches the tab index 0 state set in sirenTab, so the form opens as if the first
+        ' This matches the tab index 0 state set in ActBtnTab_Click, so the form opens as if the first
         ' tab were clicked.
         disableOptions(1)
         Panel_sirens.Enabled = True
