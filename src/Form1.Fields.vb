@@ -5,9 +5,6 @@ Partial Public Class Form1
     Private ReadOnly images(2) As Image
     Dim fileLoaded As Boolean = False
     Dim fileSaved As Boolean = False
-    ''' <summary>
-    ''' SByte limits button indices to -128 through 127.
-    ''' </summary>
     Dim currBtn As SByte = 0
     Dim myBtn As SByte = 0
     Dim BtnRef As New Button
@@ -25,7 +22,7 @@ Partial Public Class Form1
     Dim BtnCfgCol As New Collection
     Dim ABtnsCol As New Collection
     Dim DBtnCol As New Collection
-    Dim BtnClicked As Object = False
+    Dim BtnClicked As Boolean = False
     Dim saveProgBtnClicked As Boolean = False
     Dim BtnToPrgm As Integer = 0
 
@@ -43,9 +40,6 @@ Partial Public Class Form1
 
     Dim VID As Integer = &HFE1E
     Dim PID As Integer = &H1001
-    ''' <summary>
-    ''' An upper bound of 32 gives 33 slots, indices 0 to 32.
-    ''' </summary>
     Dim PortsLabels(32) As String
     Dim PortsLabelCol As New Collection
 

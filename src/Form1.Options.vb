@@ -258,14 +258,6 @@ Partial Public Class Form1
         currBtn = myBtn
         BtnNum = BtnNumVal
 
-
-        If myBtn = 25 Then
-        End If
-
-        If myBtn = 27 Then
-            activateAll()
-        End If
-
         ' 22, 23, 24 and 27 get every group; 25, 26 and 28 get none; 29 gets only the timer.
         If myBtn = 22 Or myBtn = 23 Or myBtn = 24 Or myBtn = 27 Then
             activateAll()

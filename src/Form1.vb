@@ -3,24 +3,12 @@ Imports CyUSB
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Class-level Dim fields are Private, the same as those declared with Private. Both kinds are
-    ''' reachable only from within this class.
-    ''' </summary>
     Dim disableArray As Integer()
 
     Dim clicked_Btn As Button 'used by timer event
     Dim ignTimerType As Boolean
-    ''' <summary>
-    ''' SByte holds only -128 to 127. With Visual Basic's default overflow checks, assigning 128 or
-    ''' more raises an OverflowException instead of wrapping.
-    ''' </summary>
     Dim igntimerValue As SByte
 
-    ''' <summary>
-    ''' A FileStream keeps its file handle open until Close or Dispose runs. While it stays open,
-    ''' another stream that asks for exclusive access to the same file fails.
-    ''' </summary>
     Dim xmlFileStream As System.IO.FileStream
     Dim currFilePath As String
 
@@ -35,10 +23,6 @@ Partial Public Class Form1
     Private usbDevices As USBDeviceList
     Private IxlatoUSBDevice As CyHidDevice
 
-    ''' <summary>
-    ''' Controls on this form belong to the thread that created them. Code running on this thread
-    ''' must reach them through Invoke or BeginInvoke, not directly.
-    ''' </summary>
     Private DeviceThread As System.Threading.Thread
 
     Dim TestForm As Form

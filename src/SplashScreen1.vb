@@ -1,12 +1,7 @@
 Public NotInheritable Class SplashScreen1
     Private Sub SplashScreen1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Timer1.Interval = Math.Floor(500)
+        Timer1.Interval = 500
         Timer1.Start()
-
-        'Application title
-        If My.Application.Info.Title <> "" Then
-        Else
-        End If
     End Sub
 
     ''' <summary>
